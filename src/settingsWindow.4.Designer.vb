@@ -1,0 +1,4 @@
+Partial Class settingsWindow
+    Inherits System.Windows.Forms.Form
+
+End Class
