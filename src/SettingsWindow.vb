@@ -545,9 +545,9 @@ Partial Public Class settingsWindow
 
                 cvwv = objReader.ReadLine 'http server shared options
                 If cvwv = "1" Then
-                    httpserverOpt.Checked = False
-                Else
                     httpserverOpt.Checked = True
+                Else
+                    httpserverOpt.Checked = False
                 End If
 
                 cvwv = objReader.ReadLine 'skip systeminfo

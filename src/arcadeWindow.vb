@@ -322,7 +322,7 @@ Public Class arcadeWindow
                 If prefVal = "default" Then
                     BackgroundImage = My.Resources.Arcade_Skin
                 Else
-                    BackgroundImage = Image.FromFile("\Users\" & System.Windows.Forms.SystemInformation.UserName & "\Documents\Talmenia Arcade\Skins\" & prefVal)
+                    BackgroundImage = Image.FromFile(Path.Combine("C:\Users\" & System.Windows.Forms.SystemInformation.UserName & "\Documents\Talmenia Arcade\Skins", prefVal))
                 End If
 
                 prefVal = reader.ReadLine()
@@ -1236,15 +1236,14 @@ Public Class arcadeWindow
         settingsBtn.Image = My.Resources.BLUE_UP
         settingsWindow.ShowDialog()
         settingsWindow.Dispose()
+        Gamelist_Grid.Rows.Clear()
         ' Settings are read again after the dialog closes so that changed paths take effect before
         ' the list is rebuilt.
         loadsettings()
         If PathToRom = "" Then
 
         Else
-            Gamelist_Grid.Rows.Clear()
             Gamelist_Grid.Refresh()
-            loadROMS()
             If LoadSystems Then
                 console_loader()
                 If noMAMERoms = False Then
@@ -1275,6 +1274,7 @@ Public Class arcadeWindow
 
     Private Sub arcadeWindow_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         If CheckForUpdates = True Then
+            UpdateCheck()
         End If
     End Sub
 

@@ -72,7 +72,7 @@ Public Class prefsWindow
     ''' </summary>
     Public Function loadskins()
 
-        Dim di As New IO.DirectoryInfo("\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins")
+        Dim di As New IO.DirectoryInfo("C:\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins")
 
         If Not di.Exists Then
             Return (Nothing)
@@ -144,7 +144,7 @@ Public Class prefsWindow
                 If row = "default" Then
                     arcadeWindow.BackgroundImage = My.Resources.Arcade_Skin
                 Else
-                    arcadeWindow.BackgroundImage = Bitmap.FromFile("\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins\" + row)
+                    arcadeWindow.BackgroundImage = Bitmap.FromFile(Path.Combine("C:\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins", row))
                 End If
                 currentSkin = row
 
@@ -176,7 +176,7 @@ Public Class prefsWindow
             If currentSkin = "default" Then
                 arcadeWindow.BackgroundImage = My.Resources.Arcade_Skin
             Else
-                arcadeWindow.BackgroundImage = Bitmap.FromFile("\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins\" + currentSkin)
+                arcadeWindow.BackgroundImage = Bitmap.FromFile(Path.Combine("C:\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins", currentSkin))
             End If
         End If
 
@@ -213,7 +213,7 @@ Public Class prefsWindow
         If skinList.Text = "default" Then
             arcadeWindow.BackgroundImage = My.Resources.Arcade_Skin
         Else
-            arcadeWindow.BackgroundImage = Bitmap.FromFile("\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins\" + skinList.Text)
+            arcadeWindow.BackgroundImage = Bitmap.FromFile(Path.Combine("C:\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins", skinList.Text))
         End If
 
     End Sub
