@@ -1,6 +1,8 @@
 Imports System.IO
 
 Public Class UpdateWin
+    ' Kept for the form's life: a font made from the collection is unusable once it is disposed.
+    Dim _font As Drawing.Text.PrivateFontCollection
     Protected Overrides ReadOnly Property CreateParams() _
     As System.Windows.Forms.CreateParams
         Get
@@ -15,7 +17,6 @@ Public Class UpdateWin
 
         My.Computer.Audio.Play(My.Resources.RewardSound, AudioPlayMode.Background)
 
-        Dim _font As Drawing.Text.PrivateFontCollection
         Dim fontPath As String = Path.Combine(Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Application.Info.AssemblyName), "Arcade Classic.ttf")
 
         _font = New Drawing.Text.PrivateFontCollection

@@ -1,4 +1,6 @@
 Public Class aboutWindow
+    ' Kept for the form's life: a font made from the collection is unusable once it is disposed.
+    Dim pfc As New Drawing.Text.PrivateFontCollection
 
     Private Sub closeBtn_Click(sender As Object, e As EventArgs) Handles closeBtn.Click
 
@@ -20,8 +22,6 @@ Public Class aboutWindow
         Dim applicationDataFile As String
         applicationDataFile = System.IO.Path.Combine(System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Application.Info.AssemblyName), "Arcade Classic.ttf")
 
-
-        Dim pfc As New Drawing.Text.PrivateFontCollection
 
         Me.Top = arcadeWindow.Top
         Me.Left = arcadeWindow.Left

@@ -1,0 +1,127 @@
+Imports System.IO
+Imports WindowsApplication1.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shared set-up for the tests: a scratch directory as the current directory (the program keeps
+''' its files under Windows-style names there), files written through the program's own forms, and
+''' a timer that closes the dialogs a job opens.
+''' </summary>
+Module Helpers
+
+    Public ReadOnly TestDir As String = Path.GetDirectoryName(GetType(Helpers).Assembly.Location)
+    Public Const SettingsDir As String = "C:\ProgramData\Talmenia Arcade"
+    Public Const SettingsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
+    Public Const PrefsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
+
+    ''' <summary>Starts a test in a fresh scratch directory with the shared values reset.</summary>
+    Function Scratch() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "arcade-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.CurrentDirectory = dir
+        PathofMame = "" : ParentMame = "" : PathTOMAME = "" : PathToRom = "" : PathToBIOS = ""
+        usersettings = "" : romName.Clear() : machineName.Clear()
+        useSoundFx = True : LoadArcade = True : LoadSystems = True : CheckForUpdates = True
+        Return dir
+    End Function
+
+    Function MakeFolder(name As String, ParamArray files As String()) As String
+        Dim dir As String = Path.Combine(Environment.CurrentDirectory, name)
+        Directory.CreateDirectory(dir)
+        For Each f In files
+            File.WriteAllText(Path.Combine(dir, f), "x")
+        Next
+        Return dir
+    End Function
+
+    ''' <summary>
+    ''' Writes Arcade.set the way a user does: the Settings window opened, the MAME program and the
+    ''' folders filled in, each given system's games folder set, then Save.
+    ''' </summary>
+    Sub SaveSettings(romFolder As String, ParamArray systemFolders As String())
+        Dim w As New settingsWindow()
+        w.Show()
+        w.mamePathTxt.Text = Path.Combine(TestDir, "mame.exe")
+        PathofMame = TestDir
+        ParentMame = TestDir
+        w.romPathTXT.Text = romFolder
+        w.biosPathTxt.Text = "bios"
+        For i = 0 To systemFolders.Length - 1 Step 2
+            SystemRow(w, systemFolders(i)).Cells(1).Value = systemFolders(i + 1)
+        Next
+        w.save_btn.PerformClick()
+    End Sub
+
+    Function SystemRow(w As settingsWindow, name As String) As DataGridViewRow
+        For Each row As DataGridViewRow In w.SystemsGridView.Rows
+            If row.Cells(0).Value = name Then Return row
+        Next
+        Throw New ArgumentException(name)
+    End Function
+
+    Sub WritePrefs(sound As String, arcade As String, systems As String, scroll As String, skinIndex As String, skin As String, update As String)
+        Directory.CreateDirectory(SettingsDir)
+        File.WriteAllLines(PrefsFile, {"7.1.0.0", sound, arcade, systems, scroll, skinIndex, skin, update})
+    End Sub
+
+    ''' <summary>The main window as the program opens it: the default instance, shown.</summary>
+    Function ShowMain() As arcadeWindow
+        Dim w As arcadeWindow = MyProject.Forms.arcadeWindow
+        w.Show()
+        System.Windows.Forms.Application.DoEvents()
+        Return w
+    End Function
+
+    Function GridTexts(w As arcadeWindow) As List(Of String)
+        Dim texts As New List(Of String)
+        For Each row As DataGridViewRow In w.Gamelist_Grid.Rows
+            texts.Add(CStr(row.Cells(0).Value))
+        Next
+        Return texts
+    End Function
+
+    Function ReadMameLog() As String
+        Return If(File.Exists("mame.log"), File.ReadAllText("mame.log"), "")
+    End Function
+
+    ''' <summary>
+    ''' Runs action while a timer closes every window that opens over the ones already open, and
+    ''' returns what each closed window showed: its title, then its labels' texts.
+    ''' </summary>
+    Function CloseDialogs(action As Action) As List(Of String)
+        Dim before As New List(Of Form)(System.Windows.Forms.Application.OpenForms.Cast(Of Form)())
+        Dim seen As New List(Of String)
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not before.Contains(f) AndAlso f.Visible Then
+                        seen.Add(f.GetType().Name & ": " & f.Text & " " & DialogText(f))
+                        f.Close()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    ''' <summary>The texts a window shows: its labels', or the message a message box was given.</summary>
+    Function DialogText(f As Form) As String
+        Dim text As String = ""
+        For Each field In f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If field.FieldType Is GetType(String) Then text &= " " & CStr(field.GetValue(f))
+        Next
+        For Each c As Control In f.Controls
+            text &= " " & c.Text
+        Next
+        Return text
+    End Function
+
+End Module
