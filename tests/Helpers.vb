@@ -23,6 +23,10 @@ Module Helpers
         PathofMame = "" : ParentMame = "" : PathTOMAME = "" : PathToRom = "" : PathToBIOS = ""
         usersettings = "" : romName.Clear() : machineName.Clear()
         useSoundFx = True : LoadArcade = True : LoadSystems = True : CheckForUpdates = True
+        ' My.Application.Info reads the entry assembly, which here is the test host: point it at the
+        ' program, as when the program runs.
+        GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            SetValue(MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(arcadeWindow).Assembly))
         Return dir
     End Function
 
@@ -40,6 +44,10 @@ Module Helpers
     ''' folders filled in, each given system's games folder set, then Save.
     ''' </summary>
     Sub SaveSettings(romFolder As String, ParamArray systemFolders As String())
+        SaveSettings(Nothing, romFolder, systemFolders)
+    End Sub
+
+    Sub SaveSettings(change As Action(Of settingsWindow), romFolder As String, ParamArray systemFolders As String())
         Dim w As New settingsWindow()
         w.Show()
         w.mamePathTxt.Text = Path.Combine(TestDir, "mame.exe")
@@ -50,6 +58,7 @@ Module Helpers
         For i = 0 To systemFolders.Length - 1 Step 2
             SystemRow(w, systemFolders(i)).Cells(1).Value = systemFolders(i + 1)
         Next
+        If change IsNot Nothing Then change(w)
         w.save_btn.PerformClick()
     End Sub
 
@@ -72,6 +81,28 @@ Module Helpers
         System.Windows.Forms.Application.DoEvents()
         Return w
     End Function
+
+    ''' <summary>
+    ''' Keeps Arcade.set up to the line that stands offset lines before the first line holding
+    ''' marker, and puts replacement in that place.
+    ''' </summary>
+    Sub CutSettingsAt(marker As String, offset As Integer, replacement As String)
+        Dim lines As New List(Of String)(File.ReadAllLines(SettingsFile))
+        Dim at As Integer = lines.IndexOf(marker) - offset
+        File.WriteAllLines(SettingsFile, lines.Take(at).Concat({replacement}))
+    End Sub
+
+    Function SkinFile(name As String) As String
+        Return Path.Combine("C:\Users\" & SystemInformation.UserName & "\Documents\Talmenia Arcade\Skins", name)
+    End Function
+
+    Sub Pump(milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        While DateTime.Now < until
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
 
     Function GridTexts(w As arcadeWindow) As List(Of String)
         Dim texts As New List(Of String)

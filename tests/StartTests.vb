@@ -10,29 +10,34 @@ Public Class StartTests
         WritePrefs("1", "1", "1", "1", "0", "default", "0")
         Dim w = ShowMain()
         Try
-            Assert.Equal({" Galaga (Namco rev. B)", " Pac-Man (Midway)"}, GridTexts(w).ToArray())
+            Assert.Equal({" Galaga (Namco rev. B)", " Pac-Man (Midway)"}, GridTexts(w).OrderBy(Function(t) t).ToArray())
             Assert.True(w.Gamelist_Grid.Enabled)
-            Assert.Equal("Arcade", machineName(1))
+            Assert.False(w.NoGamesLabel.Visible)
+            Assert.Equal({"Arcade", "Arcade"}, machineName.ToArray())
         Finally
-            w.Dispose()
+            w.Close()
         End Try
     End Sub
 
     <Fact>
     Sub AboutScrollsTheCreditsAndShowsClose()
         Scratch()
+        ' Without the font file the credits keep their designer font (see README on private fonts).
+        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "WindowsApplication1", "Arcade Classic.ttf"))
         Dim about As aboutWindow = MyProject.Forms.aboutWindow
         about.Show()
         Try
             Assert.Contains("MAME", about.Label1.Text)
+            Assert.Equal(446, about.Label1.Top)
             Assert.False(about.closeBtn.Visible)
             Dim until = DateTime.Now.AddSeconds(30)
             While Not about.closeBtn.Visible AndAlso DateTime.Now < until
-                System.Windows.Forms.Application.DoEvents()
-                Threading.Thread.Sleep(10)
+                Pump(50)
             End While
             Assert.True(about.closeBtn.Visible)
             Assert.True(about.Label1.Top <= 2)
+            about.closeBtn.PerformClick()
+            Assert.True(about.IsDisposed)
         Finally
             about.Dispose()
         End Try
@@ -51,7 +56,7 @@ Public Class StartTests
             Assert.Contains("Settings", seen(0))
             Assert.Contains("Play", seen(0))
         Finally
-            w.Dispose()
+            w.Close()
         End Try
     End Sub
 
