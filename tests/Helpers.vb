@@ -10,7 +10,7 @@ Imports WindowsApplication1.My
 ''' </summary>
 Module Helpers
 
-    Public ReadOnly TestDir As String = Path.GetDirectoryName(GetType(Helpers).Assembly.Location)
+    Public ReadOnly TestDir As String = Path.GetDirectoryName(New Uri(GetType(Helpers).Assembly.CodeBase).LocalPath)
     Public Const SettingsDir As String = "C:\ProgramData\Talmenia Arcade"
     Public Const SettingsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
     Public Const PrefsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
@@ -117,7 +117,7 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' Runs action while a timer closes every window that opens over the ones already open, and
+    ''' Runs action while a timer closes every dialog that opens over the windows already open, and
     ''' returns what each closed window showed: its title, then its labels' texts.
     ''' </summary>
     Function CloseDialogs(action As Action) As List(Of String)
@@ -127,7 +127,8 @@ Module Helpers
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not before.Contains(f) AndAlso f.Visible Then
+                    If Not before.Contains(f) AndAlso f.Visible AndAlso f.Modal Then
+                        before.Add(f)
                         seen.Add(f.GetType().Name & ": " & f.Text & " " & DialogText(f))
                         f.Close()
                     End If

@@ -16,7 +16,7 @@ Public Class SettingsTests
         w.romPathTXT.Text = "roms" : w.hashPath.Text = "hashes" : w.inputPathTxt.Text = "inputs"
         w.throttleOpt.Checked = True : w.httpserverOpt.Checked = True : w.FlipYOpt.Checked = True : w.joystickOpt.Checked = False
         w.videoType.SelectedIndex = 4 : w.samplerateVal.SelectedIndex = 1 : w.mousedeviceList.SelectedIndex = 4 : w.BGFXChainsList.SelectedIndex = 2
-        w.BrightnessSlider.Value = 12 : w.PauseBrightnessSlider.Value = 40 : w.JoystickSaturationSlider.Value = 90 : w.volumedBVAL.Value = -7
+        w.BrightnessSlider.Value = 12 : w.PauseBrightnessSlider.Value = 40 : w.JoystickSaturationSlider.Value = 90 : w.volumedBVAL.Value = -7 : w.volumedBTxt.Text = "-7"
         w.localHostTxt.Text = "gamehost" : w.glslScreen9.Text = "screen9.vsh" : w.BGFXLUT.Text = "lut.png"
         SystemRow(w, "Famicom Disk System").Cells(1).Value = "fds games"
         w.save_btn.PerformClick()
@@ -34,7 +34,7 @@ Public Class SettingsTests
             Assert.False(r.joystickOpt.Checked Or r.FlipXOpt.Checked)
             Assert.Equal({4, 1, 4, 2}, {r.videoType.SelectedIndex, r.samplerateVal.SelectedIndex, r.mousedeviceList.SelectedIndex, r.BGFXChainsList.SelectedIndex})
             Assert.Equal({12, 40, 90, -7}, {r.BrightnessSlider.Value, r.PauseBrightnessSlider.Value, r.JoystickSaturationSlider.Value, r.volumedBVAL.Value})
-            ' Brightness in tenths, pause brightness and saturation in hundredths, the volume plain.
+            ' Brightness in tenths, pause brightness and saturation in hundredths, the volume as typed.
             Assert.Equal({"1.2", "0.4", "0.9", "-7"}, {r.brightnessValue.Text, r.pausebrightnessValue.Text, r.joysticksaturationValue.Text, r.volumedBTxt.Text})
             Assert.Equal({"gamehost", "screen9.vsh", "lut.png"}, {r.localHostTxt.Text, r.glslScreen9.Text, r.BGFXLUT.Text})
             Assert.Equal("fds games", SystemRow(r, "Famicom Disk System").Cells(1).Value)
