@@ -96,6 +96,11 @@ Module Helpers
         Return Path.Combine("C:\Users\" & SystemInformation.UserName & "\Documents\Talmenia Arcade\Skins", name)
     End Function
 
+    ''' <summary>A user's click on a control (under Mono, setting Checked raises no CheckStateChanged).</summary>
+    Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     Sub Pump(milliseconds As Integer)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
         While DateTime.Now < until

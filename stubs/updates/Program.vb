@@ -13,18 +13,22 @@ Module Program
         listener.Start()
         Do
             Using client As TcpClient = listener.AcceptTcpClient()
-                Dim stream As NetworkStream = client.GetStream()
-                Dim reader As New IO.StreamReader(stream, Encoding.ASCII)
-                ' The request line and headers end with an empty line; a GET has no body.
-                Do
-                    Dim line As String = reader.ReadLine()
-                    If String.IsNullOrEmpty(line) Then Exit Do
-                Loop
-                Dim head As Byte() = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf &
-                    "Content-Type: text/plain" & vbCrLf & "Content-Length: " & body.Length & vbCrLf &
-                    "Connection: close" & vbCrLf & vbCrLf)
-                stream.Write(head, 0, head.Length)
-                stream.Write(body, 0, body.Length)
+                Try
+                    Dim stream As NetworkStream = client.GetStream()
+                    Dim reader As New IO.StreamReader(stream, Encoding.ASCII)
+                    ' The request line and headers end with an empty line; a GET has no body.
+                    Do
+                        Dim line As String = reader.ReadLine()
+                        If String.IsNullOrEmpty(line) Then Exit Do
+                    Loop
+                    Dim head As Byte() = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf &
+                        "Content-Type: text/plain" & vbCrLf & "Content-Length: " & body.Length & vbCrLf &
+                        "Connection: close" & vbCrLf & vbCrLf)
+                    stream.Write(head, 0, head.Length)
+                    stream.Write(body, 0, body.Length)
+                Catch ex As IO.IOException
+                    ' The client went away before the answer; wait for the next one.
+                End Try
             End Using
         Loop
     End Sub
