@@ -126,7 +126,7 @@ Module Helpers
     ''' returns what each closed window showed: its title, then its labels' texts.
     ''' </summary>
     Function CloseDialogs(action As Action) As List(Of String)
-        Dim before As New List(Of Form)(System.Windows.Forms.Application.OpenForms.Cast(Of Form)())
+        Dim before As New List(Of Form)(System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible))
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick,

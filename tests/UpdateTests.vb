@@ -1,4 +1,5 @@
 Imports System.IO
+Imports WindowsApplication1.My
 Imports System.Net
 Imports System.Net.Sockets
 
@@ -47,6 +48,8 @@ Public Class UpdateTests
 
     Function StartMain(updateLine As String) As arcadeWindow
         Scratch()
+        ' A dialog closed under Mono keeps its DialogResult, and its next ShowDialog returns at once.
+        MyProject.Forms.UpdateWin = Nothing
         SaveSettings(MakeFolder("roms"))
         WritePrefs("0", "1", "1", "1", "0", "default", updateLine)
         Dim w As arcadeWindow = Nothing
