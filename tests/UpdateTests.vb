@@ -48,7 +48,7 @@ Public Class UpdateTests
 
     Function StartMain(updateLine As String) As arcadeWindow
         Scratch()
-        ' A dialog closed under Mono keeps its DialogResult, and its next ShowDialog returns at once.
+        ' Each test starts with a new UpdateWin, as a new start of the program does.
         MyProject.Forms.UpdateWin = Nothing
         SaveSettings(MakeFolder("roms"))
         WritePrefs("0", "1", "1", "1", "0", "default", updateLine)
