@@ -122,10 +122,10 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' Runs action while a timer closes every dialog that opens over the windows already open, and
-    ''' returns what each closed window showed: its title, then its labels' texts.
+    ''' Runs action while a timer closes every dialog that opens over the windows already open (or
+    ''' hands it to answer), and returns what each dialog showed: its title, then its texts.
     ''' </summary>
-    Function CloseDialogs(action As Action) As List(Of String)
+    Function CloseDialogs(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
         Dim before As New List(Of Form)(System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible))
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 300}
@@ -135,7 +135,7 @@ Module Helpers
                     If Not before.Contains(f) AndAlso f.Visible AndAlso f.Modal Then
                         before.Add(f)
                         seen.Add(f.GetType().Name & ": " & f.Text & " " & DialogText(f))
-                        f.Close()
+                        If answer Is Nothing Then f.Close() Else answer(f)
                     End If
                 Next
             End Sub
@@ -150,6 +150,24 @@ Module Helpers
     End Function
 
     ''' <summary>The texts a window shows: its labels', or the message a message box was given.</summary>
+    ''' <summary>Answers a file dialog as a user does: types the file name and presses Open.</summary>
+    Function ChooseFile(fileName As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim controls = AllControls(f)
+                   controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = fileName
+                   controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each c As Control In parent.Controls
+            found.Add(c)
+            found.AddRange(AllControls(c))
+        Next
+        Return found
+    End Function
+
     Function DialogText(f As Form) As String
         Dim text As String = ""
         For Each field In f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)

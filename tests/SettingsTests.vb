@@ -9,6 +9,24 @@ Public Class SettingsTests
     End Function
 
     <Fact>
+    Sub ChoosingTheMameProgramFillsTheFoldersAndUnlocksThem()
+        Scratch()
+        Dim emu = MakeFolder("emu", "mame.exe")
+        Dim w = OpenSettings()
+        Try
+            Assert.False(w.Button2.Enabled Or w.romPathTXT.Enabled)
+            Dim seen = CloseDialogs(Sub() w.Button1.PerformClick(), ChooseFile(Path.Combine(emu, "mame.exe")))
+            Assert.Single(seen)
+            Assert.Equal(Path.Combine(emu, "mame.exe"), w.mamePathTxt.Text)
+            Assert.Equal({emu, emu, emu & "\roms"}, {PathofMame, ParentMame, PathToRom})
+            Assert.Equal({emu & "\roms", emu & "\bios", emu & "\bgfx", emu & "\inp"}, {w.romPathTXT.Text, w.biosPathTxt.Text, w.BGFXPath.Text, w.inputPathTxt.Text})
+            Assert.True(w.Button2.Enabled And w.inputBtn.Enabled And w.BGFXButton.Enabled And w.romPathTXT.Enabled And w.inputPathTxt.Enabled)
+        Finally
+            w.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Sub EveryKindOfValueComesBackAfterSaveAndReopen()
         Scratch()
         Dim w = OpenSettings()
