@@ -15,8 +15,22 @@ Module Helpers
     Public Const SettingsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
     Public Const PrefsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
 
+    Dim paintErrorsIgnored As Boolean
+
+    ''' <summary>
+    ''' This libgdiplus fails to paint some labels in a private font (README). Without a handler,
+    ''' Mono ends the dialog whose paint failed; any other error still fails the test.
+    ''' </summary>
+    Sub IgnorePaintErrors(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        If Not e.Exception.StackTrace.Contains("WmPaint") Then Throw e.Exception
+    End Sub
+
     ''' <summary>Starts a test in a fresh scratch directory with the shared values reset.</summary>
     Function Scratch() As String
+        If Not paintErrorsIgnored Then
+            AddHandler System.Windows.Forms.Application.ThreadException, AddressOf IgnorePaintErrors
+            paintErrorsIgnored = True
+        End If
         Dim dir As String = Path.Combine(Path.GetTempPath(), "arcade-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Environment.CurrentDirectory = dir

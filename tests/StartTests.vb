@@ -22,7 +22,8 @@ Public Class StartTests
     <Fact>
     Sub AboutScrollsTheCreditsAndShowsClose()
         Scratch()
-        ' Without the font file the credits keep their designer font (see README on private fonts).
+        ' Without the font file the credits keep their designer font: this libgdiplus gives private
+        ' fonts random line heights (README).
         File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "WindowsApplication1", "Arcade Classic.ttf"))
         Dim about As aboutWindow = MyProject.Forms.aboutWindow
         about.Show()

@@ -46,12 +46,16 @@ Public Class UpdateTests
         Environment.SetEnvironmentVariable("http_proxy", Nothing)
     End Sub
 
-    Function StartMain(updateLine As String) As arcadeWindow
+    Sub Prepare(updateLine As String)
         Scratch()
         ' Each test starts with a new UpdateWin, as a new start of the program does.
         MyProject.Forms.UpdateWin = Nothing
         SaveSettings(MakeFolder("roms"))
         WritePrefs("0", "1", "1", "1", "0", "default", updateLine)
+    End Sub
+
+    Function StartMain(updateLine As String) As arcadeWindow
+        Prepare(updateLine)
         Dim w As arcadeWindow = Nothing
         Assert.Empty(CloseDialogs(Sub() w = ShowMain()))
         Return w
@@ -90,15 +94,17 @@ Public Class UpdateTests
     Sub ShownChecksUnlessThePrefsTurnItOff()
         Serve("7.2")
         Dim w As arcadeWindow = Nothing
+        Prepare("1")
         Dim seen = CloseDialogs(Sub()
-                                    w = StartMain("1")
+                                    w = ShowMain()
                                     Pump(1500)
                                 End Sub)
         w.Close()
         Assert.StartsWith("UpdateWin", Assert.Single(seen))
 
+        Prepare("0")
         seen = CloseDialogs(Sub()
-                                w = StartMain("0")
+                                w = ShowMain()
                                 Pump(1500)
                             End Sub)
         w.Close()
