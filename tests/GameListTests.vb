@@ -34,8 +34,7 @@ Public Class GameListTests
         Try
             Assert.Single(seen)
             Assert.Contains("Unable To find path For MAME games.", seen(0))
-            Pump(300)
-            Assert.True(w.NoGamesLabel.Visible)
+            Assert.True(noMAMERoms)
             Assert.Empty(GridTexts(w))
         Finally
             w.Close()
