@@ -44,6 +44,15 @@ Module Helpers
         Return dir
     End Function
 
+    ''' <summary>
+    ''' Removes the font that checkFont writes out, so that About and UpdateWin keep their designer
+    ''' font: this libgdiplus gives private fonts random line heights, and a label that cannot
+    ''' paint is painted again for ever (README).
+    ''' </summary>
+    Sub DeleteFont()
+        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "WindowsApplication1", "Arcade Classic.ttf"))
+    End Sub
+
     Function MakeFolder(name As String, ParamArray files As String()) As String
         Dim dir As String = Path.Combine(Environment.CurrentDirectory, name)
         Directory.CreateDirectory(dir)

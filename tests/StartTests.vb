@@ -22,9 +22,7 @@ Public Class StartTests
     <Fact>
     Sub AboutScrollsTheCreditsAndShowsClose()
         Scratch()
-        ' Without the font file the credits keep their designer font: this libgdiplus gives private
-        ' fonts random line heights (README).
-        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "WindowsApplication1", "Arcade Classic.ttf"))
+        DeleteFont()
         Dim about As aboutWindow = MyProject.Forms.aboutWindow
         about.Show()
         Try

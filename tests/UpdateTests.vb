@@ -58,6 +58,7 @@ Public Class UpdateTests
         Prepare(updateLine)
         Dim w As arcadeWindow = Nothing
         Assert.Empty(CloseDialogs(Sub() w = ShowMain()))
+        DeleteFont()
         Return w
     End Function
 
@@ -96,7 +97,9 @@ Public Class UpdateTests
         Dim w As arcadeWindow = Nothing
         Prepare("1")
         Dim seen = CloseDialogs(Sub()
-                                    w = ShowMain()
+                                    w = MyProject.Forms.arcadeWindow
+                                    w.Show()
+                                    DeleteFont()
                                     Pump(1500)
                                 End Sub)
         w.Close()
