@@ -1137,12 +1137,15 @@ Public Class arcadeWindow
             Else
                 NoGamesLabel.Visible = False
                 Gamelist_Grid.Enabled = True
-                romName.Add(rom.Name)
-                machineName.Add("Arcade")
                 Dim temp() As String = Split(rom.Name, ".", 2)
+                Dim rowsBefore As Integer = Gamelist_Grid.RowCount
                 ' The grid row comes from loadGamebase, matched on the file name before its first
-                ' dot.
+                ' dot. A file gets its romName and machineName entries only when it got a row.
                 loadGamebase(temp(0))
+                If Gamelist_Grid.RowCount > rowsBefore Then
+                    romName.Add(rom.Name)
+                    machineName.Add("Arcade")
+                End If
             End If
 
         Next
@@ -1313,7 +1316,7 @@ Public Class arcadeWindow
             My.Computer.Audio.Play(My.Resources.Beep_time, AudioPlayMode.Background)
         End If
         ' Enter launches the selected game, the same as the Play button.
-        If e.KeyCode.ToString = "Return" Then
+        If e.KeyCode = Keys.Enter Then
             launchMAME()
         End If
     End Sub

@@ -45,7 +45,7 @@ Partial Class helpWin
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "Settings (the blue button): pick the MAME program and the folders follow from its folder. " &
             "On the Systems tab, set each system's games folder. Save." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "Preferences (the red button): sound effects, which lists to load, the scroll bar, the skin and the update check." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+            "Preferences (the red button): sound effects, which lists to load, the scroll bar and the skin." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
             "Play: pick a game in the list and press Play (the green button), Enter or double click it."
         '
         'helpWin

@@ -159,4 +159,38 @@ Public Class GameListTests
         End Try
     End Sub
 
+    <Fact>
+    Sub EnterStartsTheSelectedRow()
+        Dim dir = Scratch()
+        SaveSettings(MakeFolder("roms"), "Nintendo Entertainment System", MakeFolder("nes", "mario.nes", "zelda.nes"))
+        WritePrefs("1", "0", "1", "1", "0", "default", "0")
+        Dim w = ShowMain()
+        Try
+            Dim chosen = GridTexts(w)(1)
+            w.Gamelist_Grid.CurrentCell = w.Gamelist_Grid.Rows(1).Cells(0)
+            Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.Empty(CloseDialogs(Sub() onKeyDown.Invoke(w.Gamelist_Grid, {New KeyEventArgs(Keys.Enter)})))
+            Assert.StartsWith("nes -cart " & dir & "/nes\" & chosen & " ", ReadMameLog())
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub FilesMissingFromTheGameListShiftNoRows()
+        Dim dir = Scratch()
+        SaveSettings(MakeFolder("roms", "pacman.zip", "galaga.zip", "namco51.zip"),
+                     "Nintendo Entertainment System", MakeFolder("nes", "zelda.nes"))
+        WritePrefs("1", "1", "1", "1", "0", "default", "0")
+        Dim w = ShowMain()
+        Try
+            Assert.Contains("pacman.zip -rompath", Play(w, " Pac-Man (Midway)"))
+            Assert.Contains("galaga.zip -rompath", Play(w, " Galaga (Namco rev. B)"))
+            Assert.StartsWith("nes -cart " & dir & "/nes\zelda.nes", Play(w, "zelda.nes"))
+            Assert.DoesNotContain("namco51", ReadMameLog())
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
 End Class
