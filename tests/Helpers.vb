@@ -15,22 +15,8 @@ Module Helpers
     Public Const SettingsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
     Public Const PrefsFile As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
 
-    Dim paintErrorsIgnored As Boolean
-
-    ''' <summary>
-    ''' This libgdiplus fails to paint some labels in a private font (README). Without a handler,
-    ''' Mono ends the dialog whose paint failed; any other error still fails the test.
-    ''' </summary>
-    Sub IgnorePaintErrors(sender As Object, e As Threading.ThreadExceptionEventArgs)
-        If Not e.Exception.StackTrace.Contains("WmPaint") Then Throw e.Exception
-    End Sub
-
     ''' <summary>Starts a test in a fresh scratch directory with the shared values reset.</summary>
     Function Scratch() As String
-        If Not paintErrorsIgnored Then
-            AddHandler System.Windows.Forms.Application.ThreadException, AddressOf IgnorePaintErrors
-            paintErrorsIgnored = True
-        End If
         Dim dir As String = Path.Combine(Path.GetTempPath(), "arcade-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Environment.CurrentDirectory = dir
@@ -43,15 +29,6 @@ Module Helpers
             SetValue(MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(arcadeWindow).Assembly))
         Return dir
     End Function
-
-    ''' <summary>
-    ''' Removes the font that checkFont writes out, so that About and UpdateWin keep their designer
-    ''' font: this libgdiplus gives private fonts random line heights, and a label that cannot
-    ''' paint is painted again for ever (README).
-    ''' </summary>
-    Sub DeleteFont()
-        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "WindowsApplication1", "Arcade Classic.ttf"))
-    End Sub
 
     Function MakeFolder(name As String, ParamArray files As String()) As String
         Dim dir As String = Path.Combine(Environment.CurrentDirectory, name)

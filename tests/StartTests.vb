@@ -22,11 +22,17 @@ Public Class StartTests
     <Fact>
     Sub AboutScrollsTheCreditsAndShowsClose()
         Scratch()
-        DeleteFont()
+        SaveSettings(MakeFolder("roms"))
+        WritePrefs("1", "1", "1", "1", "0", "default", "0")
+        Dim w = ShowMain()
+        w.AboutToolStripMenuItem7.PerformClick()
         Dim about As aboutWindow = MyProject.Forms.aboutWindow
-        about.Show()
         Try
             Assert.Contains("MAME", about.Label1.Text)
+            ' The credits in the program's font, as high as their lines (this libgdiplus without
+            ' stubs/fontfix gives heights in the thousands or millions).
+            Assert.Equal("DejaVu Sans Mono", about.Label1.Font.FontFamily.Name)
+            Assert.InRange(about.Label1.Height, about.Label1.Text.Split(ChrW(10)).Length * about.Label1.Font.Height, 999)
             Assert.Equal(446, about.Label1.Top)
             Assert.False(about.closeBtn.Visible)
             Dim until = DateTime.Now.AddSeconds(30)
@@ -39,6 +45,7 @@ Public Class StartTests
             Assert.True(about.IsDisposed)
         Finally
             about.Dispose()
+            w.Close()
         End Try
     End Sub
 

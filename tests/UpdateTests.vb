@@ -58,7 +58,6 @@ Public Class UpdateTests
         Prepare(updateLine)
         Dim w As arcadeWindow = Nothing
         Assert.Empty(CloseDialogs(Sub() w = ShowMain()))
-        DeleteFont()
         Return w
     End Function
 
@@ -67,9 +66,20 @@ Public Class UpdateTests
         Dim w = StartMain("0")
         Try
             Serve("7.2")
-            Dim seen = CloseDialogs(Sub() w.UpdateCheck())
+            Dim family As String = "", height, linesHeight As Integer
+            Dim seen = CloseDialogs(Sub() w.UpdateCheck(),
+                                    Sub(f)
+                                        Dim label = CType(f, UpdateWin).Label1
+                                        family = label.Font.FontFamily.Name
+                                        height = label.Height
+                                        linesHeight = 2 * label.Font.Height
+                                        f.Close()
+                                    End Sub)
             Assert.StartsWith("UpdateWin", Assert.Single(seen))
             Assert.Contains("is now available", seen(0))
+            ' Its two lines in the program's font, each a line high (without stubs/fontfix: 31 pixels, or thousands).
+            Assert.Equal("DejaVu Sans Mono", family)
+            Assert.InRange(height, linesHeight, 999)
             server.Kill()
             server.WaitForExit()
 
@@ -99,7 +109,6 @@ Public Class UpdateTests
         Dim seen = CloseDialogs(Sub()
                                     w = MyProject.Forms.arcadeWindow
                                     w.Show()
-                                    DeleteFont()
                                     Pump(1500)
                                 End Sub)
         w.Close()
