@@ -168,10 +168,9 @@ Public Class arcadeWindow
             PathToConsoleRom.Add(consolerompath)
             lastsys = sys_name
             machineName.Add(sys_name)
-            ' Takes the last four characters: "game.nes" (8 characters) gives Mid from 5, ".nes".
-            ' Only four-character extensions can match. A name shorter than four characters gives
-            ' Mid a start below 1, which raises ArgumentException.
-            Dim romCheckExtentions As String = (Mid(gn, Len(gn) - 3))
+            ' Takes the last four characters: "game.nes" gives ".nes". Only four-character
+            ' extensions can match. A name shorter than four characters is taken whole.
+            Dim romCheckExtentions As String = (Strings.Right(gn, 4))
 
             ' This is an allow-list: only the listed extensions stay, and every other file is
             ' removed.
@@ -317,12 +316,13 @@ Public Class arcadeWindow
                 prefVal = reader.ReadLine()
 
                 prefVal = reader.ReadLine()
-                ' "default" uses the built-in skin. Any other value is taken as a file name in the
-                ' user's Skins folder.
-                If prefVal = "default" Then
+                ' "default" uses the built-in skin, as does a skin file deleted or renamed since.
+                ' Any other value is taken as a file name in the user's Skins folder.
+                Dim skinFile As String = Path.Combine("C:\Users\" & System.Windows.Forms.SystemInformation.UserName & "\Documents\Talmenia Arcade\Skins", prefVal)
+                If prefVal = "default" OrElse Not File.Exists(skinFile) Then
                     BackgroundImage = My.Resources.Arcade_Skin
                 Else
-                    BackgroundImage = Image.FromFile(Path.Combine("C:\Users\" & System.Windows.Forms.SystemInformation.UserName & "\Documents\Talmenia Arcade\Skins", prefVal))
+                    BackgroundImage = Image.FromFile(skinFile)
                 End If
 
                 prefVal = reader.ReadLine()
@@ -389,7 +389,7 @@ Public Class arcadeWindow
                 ps.ErrorDialog = False
                 ps.RedirectStandardError = True
                 ps.RedirectStandardInput = True
-                ps.RedirectStandardOutput = True
+                ps.RedirectStandardOutput = False
 
                 p.StartInfo = ps
                 p.Start()
@@ -429,13 +429,13 @@ Public Class arcadeWindow
                     tempName = tempName.Trim
                     ps.Arguments = " " & CommandForSystem.Item(Gamelist_Grid.CurrentCell.RowIndex) & " " & Chr(34) & tempName & Chr(34) & " -rompath " & Chr(34) & PathToConsoleRom.Item(Gamelist_Grid.CurrentCell.RowIndex) & "\" & ";" & PathToBIOS & "\ " & Chr(34) & usersettings
                 Else
-                    ps.Arguments = " " & CommandForSystem.Item(Gamelist_Grid.CurrentCell.RowIndex) & " " & Chr(34) & PathToConsoleRom.Item(Gamelist_Grid.CurrentCell.RowIndex) & "\" & tempRomname & " " & Chr(34) & " -rompath " & PathToBIOS & "\ " & usersettings
+                    ps.Arguments = " " & CommandForSystem.Item(Gamelist_Grid.CurrentCell.RowIndex) & " " & Chr(34) & PathToConsoleRom.Item(Gamelist_Grid.CurrentCell.RowIndex) & "\" & tempRomname & Chr(34) & " -rompath " & PathToBIOS & "\ " & usersettings
                 End If
                 ps.UseShellExecute = False
                 ps.ErrorDialog = False
                 ps.RedirectStandardError = True
                 ps.RedirectStandardInput = True
-                ps.RedirectStandardOutput = True
+                ps.RedirectStandardOutput = False
 
                 p.StartInfo = ps
                 p.Start()
@@ -1150,8 +1150,8 @@ Public Class arcadeWindow
 
         Next
         ' rom still holds the last file the loop visited. It is Nothing when the folder had no
-        ' files.
-        If rom Is Nothing OrElse (rom.Name = "dir.txt" Or rom.Name = "") Then
+        ' files, and dir.txt when that was the only one.
+        If rom Is Nothing OrElse (roms.Length = 1 And rom.Name = "dir.txt") Then
             NoGamesLabel.Visible = True
             Gamelist_Grid.Enabled = False
         End If

@@ -50,8 +50,8 @@ Public Class prefsWindow
             file.WriteLine("0")
         End If
 
-        ' Both index and name are saved; loading selects the list entry by index but applies the
-        ' skin by name.
+        ' Both index and name are saved; loading selects the list entry and applies the skin by
+        ' name.
         file.WriteLine(skinList.SelectedIndex.ToString)
 
         file.WriteLine(skinList.Text)
@@ -73,6 +73,8 @@ Public Class prefsWindow
     Public Function loadskins()
 
         Dim di As New IO.DirectoryInfo("C:\Users\" + SystemInformation.UserName + "\Documents\Talmenia Arcade\Skins")
+        skinList.Items.Clear()
+        skinList.Items.Add("default")
 
         If Not di.Exists Then
             Return (Nothing)
@@ -80,11 +82,14 @@ Public Class prefsWindow
 
         Dim files As IO.FileInfo()
         files = di.GetFiles()
-        skinList.Items.Clear()
-        skinList.Items.Add("default")
 
+        ' Only the files that load as pictures are offered.
         For Each File In files
-            skinList.Items.Add(File.Name)
+            Try
+                Image.FromFile(File.FullName).Dispose()
+                skinList.Items.Add(File.Name)
+            Catch ex As OutOfMemoryException
+            End Try
         Next
 
 
@@ -137,10 +142,12 @@ Public Class prefsWindow
                     verticalScroll_CB.Checked = False
                 End If
 
-                ' The saved index must still point into the list loadskins just built.
-                skinList.SelectedIndex = Convert.ToInt32(file.ReadLine())
-
+                ' The saved index is passed over: the entry is chosen by the saved name, and a skin
+                ' deleted or renamed since falls back to "default".
                 row = file.ReadLine()
+                row = file.ReadLine()
+                If Not skinList.Items.Contains(row) Then row = "default"
+                skinList.SelectedIndex = skinList.Items.IndexOf(row)
                 If row = "default" Then
                     arcadeWindow.BackgroundImage = My.Resources.Arcade_Skin
                 Else

@@ -442,11 +442,12 @@ Partial Public Class settingsWindow
     Function saveMameIni()
 
         Dim strFileName As String = mameiniTxt.Text
-        Dim strDirectory As String = mameiniTxt.Text
+        Dim strDirectory As String = Path.GetDirectoryName(mameiniTxt.Text)
 
-        If System.IO.File.Exists(strFileName) AndAlso Not System.IO.File.Exists(strDirectory) Then
+        ' The file found at the first save is kept once, as "Original mame.ini" beside it.
+        If System.IO.File.Exists(strFileName) AndAlso Not System.IO.File.Exists(Path.Combine(strDirectory, "Original mame.ini")) Then
             Dim strExistingFile As String = mameiniTxt.Text
-            Dim strNewFile As String = mameiniTxt.Text & "\Original mame.ini"
+            Dim strNewFile As String = Path.Combine(strDirectory, "Original mame.ini")
 
             If System.IO.File.Exists(strExistingFile) Then
                 System.IO.File.Copy(strExistingFile, strNewFile)
@@ -485,7 +486,7 @@ Partial Public Class settingsWindow
         ' or trailing spaces are kept.
         file.WriteLine("artpath " & artworkPath.Text)
         file.WriteLine("ctrlrpath ctrlr")
-        file.WriteLine("inipath " & mameiniTxt.Text & ".;ini")
+        file.WriteLine("inipath " & strDirectory & ";ini")
         file.WriteLine("fontpath .")
         file.WriteLine("cheatpath " & cheatPathTxt.Text)
         file.WriteLine("crosshairpath crosshair")

@@ -78,9 +78,8 @@ Partial Public Class settingsWindow
             ' changes only the text box, not PathToRom.
             PathToRom = romPathTXT.Text
 
-            ' The ini path does not follow the chosen folder. It is built from the Windows user
-            ' name instead, so user "player" gives "C:\Users\player\mame.ini".
-            mameiniTxt.Text = "C:\Users\" & SystemInformation.UserName & "\mame.ini"
+            ' The ini file sits in the same folder: "C:\emu\mame.ini".
+            mameiniTxt.Text = MyFolder & "\mame.ini"
             cheatPathTxt.Text = MyFolder & "\cheat"
             cfgPathTxt.Text = MyFolder & "\cfg"
             nvramPathTxt.Text = MyFolder & "\nvram"
@@ -212,7 +211,7 @@ Partial Public Class settingsWindow
         videoType.Items.Clear()
         videoType.Items.Add("auto")
         videoType.Items.Add("gdi")
-        videoType.Items.Add("dddraw")
+        videoType.Items.Add("ddraw")
         videoType.Items.Add("d3d")
         videoType.Items.Add("bgfx")
         ' Index 3 selects "d3d" as the default video type.
@@ -443,9 +442,9 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub BGFXShadowButton_Click(sender As Object, e As EventArgs) Handles BGFXShadowButton.Click
-        Dim Result As New FolderBrowserDialog
+        Dim Result As New OpenFileDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            BGFXShadow.Text = Result.SelectedPath.ToString()
+            BGFXShadow.Text = Result.FileName
         End If
     End Sub
 
@@ -466,9 +465,9 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub BGFXLUT_Btn_Click(sender As Object, e As EventArgs) Handles BGFXLUT_Btn.Click
-        Dim Result As New FolderBrowserDialog
+        Dim Result As New OpenFileDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            BGFXLUT.Text = Result.SelectedPath.ToString()
+            BGFXLUT.Text = Result.FileName
         End If
     End Sub
 

@@ -45,7 +45,7 @@ Public Class GameListTests
     Sub ConsoleListsKeepFilesByEachSystemsRules()
         Scratch()
         SaveSettings(MakeFolder("roms"),
-                     "Nintendo Entertainment System", MakeFolder("nes", "mario.nes", "zelda.zip", "notes.txt"),
+                     "Nintendo Entertainment System", MakeFolder("nes", "mario.nes", "zelda.zip", "notes.txt", "ab"),
                      "TurboGrafx 16", MakeFolder("tg16", "bonk.pce", "ys.cue"),
                      "TurboGrafx 16 CD", MakeFolder("tg16cd", "ys.cue", "ys.bin"),
                      "NEO-GEO AES", MakeFolder("aes", "kof98.zip"),
@@ -64,7 +64,7 @@ Public Class GameListTests
                                "***** NEO-GEO AES *****", "kof98", "***** Playstation *****", "ridge.chd"}
                 Assert.Contains(shown, texts)
             Next
-            For Each dropped In {"notes.txt", "ys.bin", "kof98.zip", "ridge.zip"}
+            For Each dropped In {"notes.txt", "ab", "ys.bin", "kof98.zip", "ridge.zip"}
                 Assert.DoesNotContain(dropped, texts)
             Next
             Assert.Equal(1, texts.Where(Function(t) t = "ys.cue").Count())
@@ -124,7 +124,7 @@ Public Class GameListTests
             Dim arcade = Play(w, " Pac-Man (Midway)")
             Assert.Contains("pacman.zip -rompath", arcade)
             Assert.Contains("-cheatpath", arcade)
-            Assert.StartsWith("nes -cart " & dir & "/nes\mario.nes", Play(w, "mario.nes"))
+            Assert.StartsWith("nes -cart " & dir & "/nes\mario.nes -rompath", Play(w, "mario.nes"))
             Dim cd = Play(w, "ys.cue")
             Assert.StartsWith("pce -cdrom " & dir & "/tg16cd\ys.cue -cart " & dir & "/tg16\CDSuperSystemCard.zip -rompath", cd)
             Assert.StartsWith("aes -cart kof98 -rompath", Play(w, "kof98"))

@@ -24,6 +24,7 @@ Public Class PrefsTests
         Scratch()
         Dim w = StartWithSkin()
         Try
+            File.WriteAllText(SkinFile("desktop.ini"), "[.ShellClassInfo]")
             Dim p = OpenPrefs()
             Assert.Equal({"default", "neon.png"}, p.skinList.Items.Cast(Of String)().ToArray())
             p.skinList.SelectedIndex = 1
@@ -65,6 +66,20 @@ Public Class PrefsTests
             Assert.False(p.soundfxOpt.Checked Or p.loadArcade_CB.Checked Or p.verticalScroll_CB.Checked Or p.UpdateCheckBox.Checked)
             Assert.True(p.loadSystems_CB.Checked)
             Assert.Equal("neon.png", p.skinList.Text)
+            p.Close()
+            w.Close()
+
+            ' The saved skin deleted since, then the whole Skins folder: the default skin.
+            File.Delete(SkinFile("neon.png"))
+            w = ShowMain()
+            Assert.Equal(New Size(914, 801), w.BackgroundImage.Size)
+            Assert.Contains("mario.nes", GridTexts(w))
+            p = OpenPrefs()
+            Assert.Equal("default", p.skinList.Text)
+            p.Close()
+            Directory.Delete(SkinFile(""), True)
+            p = OpenPrefs()
+            Assert.Equal({"default"}, p.skinList.Items.Cast(Of String)().ToArray())
             p.Close()
         Finally
             w.Close()

@@ -27,6 +27,21 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub ShadowMaskAndLutAreChosenAsFiles()
+        Scratch()
+        Dim bgfx = MakeFolder("bgfx", "mask.png", "lut.png")
+        Dim w = OpenSettings()
+        Try
+            w.tabs.SelectedTab = w.TabPage3
+            Assert.Single(CloseDialogs(Sub() w.BGFXShadowButton.PerformClick(), ChooseFile(Path.Combine(bgfx, "mask.png"))))
+            Assert.Single(CloseDialogs(Sub() w.BGFXLUT_Btn.PerformClick(), ChooseFile(Path.Combine(bgfx, "lut.png"))))
+            Assert.Equal({Path.Combine(bgfx, "mask.png"), Path.Combine(bgfx, "lut.png")}, {w.BGFXShadow.Text, w.BGFXLUT.Text})
+        Finally
+            w.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Sub EveryKindOfValueComesBackAfterSaveAndReopen()
         Scratch()
         Dim w = OpenSettings()
