@@ -1,4 +1,0 @@
-Partial Class settingsWindow
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class settingsWindow
-    Inherits System.Windows.Forms.Form
-
-End Class
