@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class UpdateWin
     ' Kept for the form's life: a font made from the collection is unusable once it is disposed.
-    Dim _font As Drawing.Text.PrivateFontCollection
+    Dim pfc As Drawing.Text.PrivateFontCollection
     Protected Overrides ReadOnly Property CreateParams() _
     As System.Windows.Forms.CreateParams
         Get
@@ -19,13 +19,13 @@ Public Class UpdateWin
 
         Dim fontPath As String = Path.Combine(Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Application.Info.AssemblyName), "Arcade Classic.ttf")
 
-        _font = New Drawing.Text.PrivateFontCollection
+        pfc = New Drawing.Text.PrivateFontCollection
 
         ' Without the font file the label keeps its designer font; Families(0) is the file just
         ' added to a fresh collection.
         If File.Exists(fontPath) Then
-            _font.AddFontFile(fontPath)
-            Label1.Font = New Drawing.Font(_font.Families(0), 14, FontStyle.Regular)
+            pfc.AddFontFile(fontPath)
+            Label1.Font = New Drawing.Font(pfc.Families(0), 14, FontStyle.Regular)
         End If
 
     End Sub

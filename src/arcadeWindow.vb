@@ -487,7 +487,7 @@ Public Class arcadeWindow
             'Load the settings from file, Declair other nassesarly vars
             Dim Line As String
             Dim line2 As String
-            Dim index1, index2, index3, index4, index5, maxindex As Integer
+            Dim lastSystemIndex, index2, index3, index4, index5, maxindex As Integer
             ' The settings file is positional: each ReadLine takes the next line. The order here
             ' has to match the order the file is written in, and one added or missing line shifts
             ' every later value.
@@ -569,7 +569,7 @@ Public Class arcadeWindow
 
             ' This is the number used by the system loop below. Convert.ToInt32 throws
             ' FormatException on a line that is not a whole number.
-            index1 = Convert.ToInt32(reader.ReadLine())
+            lastSystemIndex = Convert.ToInt32(reader.ReadLine())
 
             ' One placeholder per arcade ROM. The arcade rows fill the top of the grid, so these
             ' keep the row-indexed lists in step before any console rows are appended. This
@@ -586,18 +586,18 @@ Public Class arcadeWindow
 
             Next index2
 
-            ' index1 is used as the last index, not as a count. 0 To index1 reads index1 + 1
-            ' records of five lines each, so 3 gives 4 records and 20 lines.
-            For index3 = 0 To index1
-                Dim LinefromList As String = reader.ReadLine
-                Dim gameSys As String = reader.ReadLine
-                Dim GameRompath As String = reader.ReadLine
-                Dim GameCompany As String = reader.ReadLine
-                Dim GameCommand As String = reader.ReadLine
+            ' The loop runs from 0 to lastSystemIndex, so it reads lastSystemIndex + 1 records of
+            ' five lines each: 3 gives 4 records and 20 lines.
+            For index3 = 0 To lastSystemIndex
+                Dim recordName As String = reader.ReadLine
+                Dim recordRomPath As String = reader.ReadLine
+                Dim recordCompany As String = reader.ReadLine
+                Dim recordCommand As String = reader.ReadLine
+                Dim recordEnabled As String = reader.ReadLine
 
                 ' A record with an empty second line adds nothing. Its five lines are still
                 ' consumed, so the reads after the loop stay in position.
-                If gameSys = vbNullString Then
+                If recordRomPath = vbNullString Then
 
 
                 Else
@@ -611,12 +611,12 @@ Public Class arcadeWindow
 
                     ' The five lines are stored in this order: name, ROM folder, company, command
                     ' and enabled flag.
-                    SystemName.Add(LinefromList)
-                    SystemRomPath.Add(gameSys)
+                    SystemName.Add(recordName)
+                    SystemRomPath.Add(recordRomPath)
 
-                    SystemCompany.Add(GameRompath)
-                    SystemCommand.Add(GameCompany)
-                    SystemEnabled.Add(GameCommand)
+                    SystemCompany.Add(recordCompany)
+                    SystemCommand.Add(recordCommand)
+                    SystemEnabled.Add(recordEnabled)
 
                 End If
 

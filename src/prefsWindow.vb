@@ -9,19 +9,19 @@ Public Class prefsWindow
     ''' </summary>
     Public Function savePrefs()
 
-        Dim ipath As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
-        Dim pdir As String = "C:\ProgramData\Talmenia Arcade"
+        Dim prefsPath As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
+        Dim prefsDir As String = "C:\ProgramData\Talmenia Arcade"
 
-        If Not Directory.Exists(pdir) Then
-            Directory.CreateDirectory(pdir)
+        If Not Directory.Exists(prefsDir) Then
+            Directory.CreateDirectory(prefsDir)
         End If
 
-        If IO.File.Exists(ipath) Then
+        If IO.File.Exists(prefsPath) Then
             'do nothing
         End If
 
         ' False overwrites any earlier prefs file instead of appending to it.
-        Dim file As New System.IO.StreamWriter(ipath, False)
+        Dim file As New System.IO.StreamWriter(prefsPath, False)
 
 
         file.WriteLine(My.Application.Info.Version.ToString)
@@ -97,8 +97,8 @@ Public Class prefsWindow
 
     Private Sub prefsWindow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim ipath As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
-        Dim pdir As String = "C:\ProgramData\Talmenia Arcade"
+        Dim prefsPath As String = "C:\ProgramData\Talmenia Arcade\Arcade.prefs"
+        Dim prefsDir As String = "C:\ProgramData\Talmenia Arcade"
         Dim row As String
 
         ' currentSkin keeps the skin in effect when the dialog opened, so Cancel can undo
@@ -106,9 +106,9 @@ Public Class prefsWindow
         currentSkin = "default"
         loadskins()
         skinList.SelectedIndex = 0
-        If Directory.Exists(pdir) Then
-            If File.Exists(ipath) Then
-                Dim file As New System.IO.StreamReader(ipath)
+        If Directory.Exists(prefsDir) Then
+            If File.Exists(prefsPath) Then
+                Dim file As New System.IO.StreamReader(prefsPath)
                 ' The first line holds the version that wrote the file and is skipped.
                 row = file.ReadLine()
 

@@ -199,7 +199,7 @@ Partial Public Class settingsWindow
         frameskipVal.Text = frameskipSlider.Value.ToString()
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub settingsWindow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         numScreensVal.Items.Clear()
         numScreensVal.Items.Add("1")
@@ -460,7 +460,7 @@ Partial Public Class settingsWindow
 
     End Sub
 
-    Private Sub MaskedTextBox1_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles beamMinWidthValue.MaskInputRejected
+    Private Sub beamMinWidthValue_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles beamMinWidthValue.MaskInputRejected
 
     End Sub
 
@@ -549,7 +549,7 @@ Partial Public Class settingsWindow
 
     End Sub
 
-    Private Sub prescalVal_TextChanged(sender As Object, e As EventArgs) Handles glslPrescaleVal.TextChanged
+    Private Sub glslPrescaleVal_TextChanged(sender As Object, e As EventArgs) Handles glslPrescaleVal.TextChanged
 
     End Sub
 

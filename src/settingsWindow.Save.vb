@@ -13,7 +13,7 @@ Partial Public Class settingsWindow
         ' The location is fixed and does not depend on the user's profile. The folder is created
         ' below when it is missing, so the StreamWriter can open the file.
         Dim strDirectory As String = "C:\ProgramData\Talmenia Arcade"
-        Dim strFileLine As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
+        Dim strFileName As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
 
         If Directory.Exists(strDirectory) Then
 
@@ -21,13 +21,13 @@ Partial Public Class settingsWindow
             Directory.CreateDirectory(strDirectory)
         End If
         Dim fileExists As Boolean
-        fileExists = System.IO.File.Exists(strFileLine)
+        fileExists = System.IO.File.Exists(strFileName)
         'Declare variable 
         Dim file As System.IO.StreamWriter
 
         ' Append is False, so an existing Arcade.set is replaced in full on every save rather than
         ' extended.
-        file = New System.IO.StreamWriter(strFileLine, False)
+        file = New System.IO.StreamWriter(strFileName, False)
 
         ' version and ParentMame lead the file, ahead of the twenty-one folder paths that follow.
         file.WriteLine(version)

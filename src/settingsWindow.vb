@@ -30,7 +30,7 @@ Partial Public Class settingsWindow
         Dim emuText As String
         Dim frontEndText As String
         Dim systemsList As String
-        Dim art As String
+        Dim status As String
 
         systemsList = My.Resources.Systems
 
@@ -52,16 +52,13 @@ Partial Public Class settingsWindow
                 SystemsGridView.Rows(counter).Cells(0).Value = systemName
 
                 emuText = parser.ReadLine()
-                emuText.Trim()
                 SystemsGridView.Rows(counter).Cells(2).Value = emuText
                 frontEndText = parser.ReadLine()
-                frontEndText.Trim()
                 SystemsGridView.Rows(counter).Cells(3).Value = frontEndText
                 ' The front end cell joins two lines with a space, so "A" and "B" become "A B".
                 SystemsGridView.Rows(counter).Cells(3).Value = SystemsGridView.Rows(counter).Cells(3).Value + " " + parser.ReadLine 'name of system
-                art = parser.ReadLine()
-                art.Trim()
-                SystemsGridView.Rows(counter).Cells(4).Value = art
+                status = parser.ReadLine()
+                SystemsGridView.Rows(counter).Cells(4).Value = status
 
                 ' A disabled row gets a read-only folder cell and a grey name. Browsing is also
                 ' refused for it, because only "enabled" rows open the dialog.
@@ -104,7 +101,7 @@ Partial Public Class settingsWindow
     Function loadsettings()
         Dim path As String = "C:\ProgramData\Talmenia Arcade\Arcade.set"
         Dim version As String
-        Dim cvwv As String
+        Dim settingValue As String
 
         ' With no settings folder or file, the form keeps its designer defaults and every path
         ' control stays as it was.
@@ -171,14 +168,14 @@ Partial Public Class settingsWindow
         For y As Integer = 0 To System.Convert.ToInt32(objReader.ReadLine) 'numsystems
             Dim systemName As String
             Dim gamePath As String
-            Dim gameArt As String
+            Dim emuText As String
             Dim gameStatus As String
             Dim frontEND As String
             ' Every record must be read in full, even when no grid row matches it. Skipping lines
             ' would shift every video, audio and input field that follows.
             systemName = objReader.ReadLine 'system/core
             gamePath = objReader.ReadLine 'games path
-            gameArt = objReader.ReadLine 'emu end art??
+            emuText = objReader.ReadLine 'emulator
             frontEND = objReader.ReadLine 'frontend
             gameStatus = objReader.ReadLine 'enabled/disabled
             ' Every row whose name equals the saved system is updated, so duplicate names in the
@@ -187,7 +184,7 @@ Partial Public Class settingsWindow
                 If SystemsGridView.Rows(p).Cells(0).Value = systemName Then
                     SystemsGridView.Rows(p).Cells(0).Value = systemName
                     SystemsGridView.Rows(p).Cells(1).Value = gamePath
-                    SystemsGridView.Rows(p).Cells(2).Value = gameArt
+                    SystemsGridView.Rows(p).Cells(2).Value = emuText
                     SystemsGridView.Rows(p).Cells(3).Value = frontEND
                     ' A system marked enabled in the built-in list stays enabled. Only rows not
                     ' marked enabled take the status saved in the file.
@@ -199,8 +196,8 @@ Partial Public Class settingsWindow
             Next
         Next
 
-        cvwv = objReader.ReadLine 'autoframeskip
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'autoframeskip
+        If settingValue = "1" Then
             autoframeskipOpt.Checked = True
         Else
             autoframeskipOpt.Checked = False
@@ -208,8 +205,8 @@ Partial Public Class settingsWindow
 
         frameskipVal.Text = objReader.ReadLine 'frameskip
 
-        cvwv = objReader.ReadLine 'throttle
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'throttle
+        If settingValue = "1" Then
             throttleOpt.Checked = True
         Else
             throttleOpt.Checked = False
@@ -217,46 +214,46 @@ Partial Public Class settingsWindow
         speedVal.Text = objReader.ReadLine 'speed
         ' This line is read and discarded so that the following fields stay at their positions in
         ' the file.
-        cvwv = objReader.ReadLine
+        settingValue = objReader.ReadLine
         numprocVal.Text = objReader.ReadLine 'numProc
-        cvwv = objReader.ReadLine 'rotate
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'rotate
+        If settingValue = "1" Then
             rotateOpt.Checked = True
         Else
             rotateOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'switchres
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'switchres
+        If settingValue = "1" Then
             resSwitchOpt.Checked = True
         Else
             resSwitchOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'window Mode
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'window Mode
+        If settingValue = "1" Then
             windowModeOpt.Checked = True
         Else
             windowModeOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'maximize
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'maximize
+        If settingValue = "1" Then
             maxWindowOpt.Checked = True
         Else
             maxWindowOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'keepaspect
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'keepaspect
+        If settingValue = "1" Then
             aspectOpt.Checked = True
         Else
             aspectOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'synced refresh
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'synced refresh
+        If settingValue = "1" Then
             waitSyncOpt.Checked = True
         Else
             waitSyncOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'waitvsync
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'waitvsync
+        If settingValue = "1" Then
             syncRefreshOpt.Checked = True
         Else
             syncRefreshOpt.Checked = False
@@ -267,13 +264,13 @@ Partial Public Class settingsWindow
         numScreensVal.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'numscreens -
 
         ' This line is read and discarded to keep the video mode index aligned with its line.
-        cvwv = objReader.ReadLine
+        settingValue = objReader.ReadLine
         videoType.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'video
 
         ' This line and the next form a pair; only the second one holds the filter flag.
-        cvwv = objReader.ReadLine
-        cvwv = objReader.ReadLine 'flters
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine
+        settingValue = objReader.ReadLine 'flters
+        If settingValue = "1" Then
             filterOpt.Checked = True
         Else
             filterOpt.Checked = False
@@ -281,9 +278,9 @@ Partial Public Class settingsWindow
 
         prescaleVal.Text = objReader.ReadLine 'pre scale
         priorityVal.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'priority
-        cvwv = objReader.ReadLine
-        cvwv = objReader.ReadLine 'trippleBuffer
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine
+        settingValue = objReader.ReadLine 'trippleBuffer
+        If settingValue = "1" Then
             trippleBufferOpt.Checked = True
         Else
             trippleBufferOpt.Checked = False
@@ -292,7 +289,7 @@ Partial Public Class settingsWindow
         effectList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'effect
 
         ' This line is read and discarded so that brightness is taken from the correct line.
-        cvwv = objReader.ReadLine
+        settingValue = objReader.ReadLine
         BrightnessSlider.Value = System.Convert.ToInt32(objReader.ReadLine) 'bright
 
         ' Sliders store tenths, so a stored 12 shows as 1.2.
@@ -315,60 +312,60 @@ Partial Public Class settingsWindow
 
         samplerateVal.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'sample rate
 
-        cvwv = objReader.ReadLine  'samples
+        settingValue = objReader.ReadLine  'samples
 
         audiolatencyVal.Text = objReader.ReadLine 'latency
-        cvwv = objReader.ReadLine 'syncin
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'syncin
+        If settingValue = "1" Then
             cheatOpt.Checked = True
         Else
             cheatOpt.Checked = False
         End If
 
-        cvwv = objReader.ReadLine 'observe input
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'observe input
+        If settingValue = "1" Then
             quitOpt.Checked = True
         Else
             quitOpt.Checked = False
         End If
 
-        cvwv = objReader.ReadLine 'mouse
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'mouse
+        If settingValue = "1" Then
             mouseCursorOpt.Checked = True
         Else
             mouseCursorOpt.Checked = False
         End If
 
-        cvwv = objReader.ReadLine 'lightgunmouse
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'lightgunmouse
+        If settingValue = "1" Then
             mouseInputOpt.Checked = True
         Else
             mouseInputOpt.Checked = False
         End If
-        cvwv = objReader.ReadLine 'joystick
+        settingValue = objReader.ReadLine 'joystick
 
-        If cvwv = "1" Then
+        If settingValue = "1" Then
             joystickOpt.Checked = True
         Else
             joystickOpt.Checked = False
         End If
 
-        cvwv = objReader.ReadLine 'coinok
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'coinok
+        If settingValue = "1" Then
             coinlockoutOpt.Checked = True
         Else
             coinlockoutOpt.Checked = False
         End If
 
-        cvwv = objReader.ReadLine 'multi keyboard
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'multi keyboard
+        If settingValue = "1" Then
             multikeyboardOpt.Checked = True
         Else
             multikeyboardOpt.Checked = False
         End If
 
-        cvwv = objReader.ReadLine 'multi mouse
-        If cvwv = "1" Then
+        settingValue = objReader.ReadLine 'multi mouse
+        If settingValue = "1" Then
             multimouseOpt.Checked = True
         Else
             multimouseOpt.Checked = False
@@ -384,22 +381,22 @@ Partial Public Class settingsWindow
         ' tenths.
         joysticksaturationValue.Text = JoystickSaturationSlider.Value / 100
 
-        cvwv = objReader.ReadLine 'natural
+        settingValue = objReader.ReadLine 'natural
         ' This line is either the marker "3dScreen 0" or the uneven-stretch flag. With the marker,
         ' none of the advanced video lines are read, and the shader folder defaults to the parent
         ' folder. For example, ParentMame "C:\mame" gives "C:\mame\bgfx".
-        If cvwv = "3dScreen 0" Then 'switch for advanced video tab dont do anything to 3d
+        If settingValue = "3dScreen 0" Then 'switch for advanced video tab dont do anything to 3d
             'just skip reading
             BGFXPath.Text = ParentMame & "\bgfx"
         Else
-            If cvwv = "1" Then 'uneven stretch
+            If settingValue = "1" Then 'uneven stretch
                 unevenStretchOpt.Checked = True
             Else
                 unevenStretchOpt.Checked = False
             End If
 
-            cvwv = objReader.ReadLine 'uneven Stretch X
-            If cvwv = "1" Then
+            settingValue = objReader.ReadLine 'uneven Stretch X
+            If settingValue = "1" Then
                 unevenStretchXOpt.Checked = True
             Else
                 unevenStretchXOpt.Checked = False
@@ -408,10 +405,10 @@ Partial Public Class settingsWindow
             BGFXPath.Text = objReader.ReadLine
             BGFXList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine)
             ' These two lines are read and discarded between the shader list and the chains list.
-            cvwv = objReader.ReadLine
-            cvwv = objReader.ReadLine
+            settingValue = objReader.ReadLine
+            settingValue = objReader.ReadLine
             BGFXChainsList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine)
-            cvwv = objReader.ReadLine
+            settingValue = objReader.ReadLine
             BGFXShadow.Text = objReader.ReadLine
 
             ' Files whose version compares below "7.1" end after the shadow mask line. Reading the
@@ -419,92 +416,92 @@ Partial Public Class settingsWindow
             If version >= "7.1" Then 'bgfx LUT was implimented in 7.1
                 BGFXLUT.Text = objReader.ReadLine
 
-                cvwv = objReader.ReadLine 'refresh speed
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'refresh speed
+                If settingValue = "1" Then
                     refreshSpeedOpt.Checked = True
                 Else
                     refreshSpeedOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'uneven stretch Y
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'uneven stretch Y
+                If settingValue = "1" Then
                     unevenStretchYOpt.Checked = True
                 Else
                     unevenStretchYOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'auto stretch xy
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'auto stretch xy
+                If settingValue = "1" Then
                     autostretchXYOpt.Checked = True
                 Else
                     autostretchXYOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'low latency
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'low latency
+                If settingValue = "1" Then
                     lowLatencyOpt.Checked = True
                 Else
                     lowLatencyOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'integer scaleing
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'integer scaleing
+                If settingValue = "1" Then
                     integerOverscanOpt.Checked = True
                 Else
                     integerOverscanOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'rotate right
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'rotate right
+                If settingValue = "1" Then
                     rotateRightOpt.Checked = True
                 Else
                     rotateRightOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'rotate left
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'rotate left
+                If settingValue = "1" Then
                     rotateLeftOpt.Checked = True
                 Else
                     rotateLeftOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'auto rotate right
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'auto rotate right
+                If settingValue = "1" Then
                     autoRotateRightOpt.Checked = True
                 Else
                     autoRotateRightOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'auto rotate left
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'auto rotate left
+                If settingValue = "1" Then
                     autoRotateLeftOpt.Checked = True
                 Else
                     autoRotateLeftOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'flipX
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'flipX
+                If settingValue = "1" Then
                     FlipXOpt.Checked = True
                 Else
                     FlipXOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'FlipY
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'FlipY
+                If settingValue = "1" Then
                     FlipYOpt.Checked = True
                 Else
                     FlipYOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'centerH
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'centerH
+                If settingValue = "1" Then
                     centerHorzOpt.Checked = True
                 Else
                     centerHorzOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'centerV 
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'centerV 
+                If settingValue = "1" Then
                     centerVertOpt.Checked = True
                 Else
                     centerVertOpt.Checked = False
@@ -522,43 +519,43 @@ Partial Public Class settingsWindow
                 volumedBTxt.Text = objReader.ReadLine
                 volumedBVAL.Value = System.Convert.ToInt32(objReader.ReadLine)
 
-                cvwv = objReader.ReadLine 'artwork Crop
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'artwork Crop
+                If settingValue = "1" Then
                     ArtWorkCropOpt.Checked = True
                 Else
                     ArtWorkCropOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'plugins
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'plugins
+                If settingValue = "1" Then
                     PluginsOpt.Checked = True
                 Else
                     PluginsOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'comframesync
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'comframesync
+                If settingValue = "1" Then
                     CommFrameSyncOpt.Checked = True
                 Else
                     CommFrameSyncOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'http server shared options
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'http server shared options
+                If settingValue = "1" Then
                     httpserverOpt.Checked = True
                 Else
                     httpserverOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'skip systeminfo
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'skip systeminfo
+                If settingValue = "1" Then
                     skipSystemInfoOpt.Checked = True
                 Else
                     skipSystemInfoOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'saveNVRAM
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'saveNVRAM
+                If settingValue = "1" Then
                     nvramSaveOpt.Checked = True
                 Else
                     nvramSaveOpt.Checked = False
@@ -572,15 +569,15 @@ Partial Public Class settingsWindow
                 httpRootTxt.Text = objReader.ReadLine
                 languageTxt.Text = objReader.ReadLine
 
-                cvwv = objReader.ReadLine 'lightgun
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'lightgun
+                If settingValue = "1" Then
                     lightgunOpt.Checked = True
                 Else
                     lightgunOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'joystickcont
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'joystickcont
+                If settingValue = "1" Then
                     joystickContOpt.Checked = True
                 Else
                     joystickContOpt.Checked = False
@@ -589,64 +586,64 @@ Partial Public Class settingsWindow
                 paddleDeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'paddle
                 ' Each device list index is followed by a line that is read and discarded. The
                 ' layout alternates index, spare line through the mouse entry.
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 adstickDeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'adstick
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 pedaldeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'pedal
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 dialdeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'dial
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 trackballdeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'trackball
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 lightgundeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'lightgun
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 positionaldeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'positional
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
                 mousedeviceList.SelectedIndex = System.Convert.ToInt32(objReader.ReadLine) 'mouse
-                cvwv = objReader.ReadLine
+                settingValue = objReader.ReadLine
 
-                cvwv = objReader.ReadLine 'bilinear fliter
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'bilinear fliter
+                If settingValue = "1" Then
                     bilinearFliterOpt.Checked = True
                 Else
                     bilinearFliterOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'gl force power
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'gl force power
+                If settingValue = "1" Then
                     forcepowerOpt.Checked = True
                 Else
                     forcepowerOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'gl NO TEXTURE RECTANAGLE 
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'gl NO TEXTURE RECTANAGLE 
+                If settingValue = "1" Then
                     notextureRectOpt.Checked = True
                 Else
                     notextureRectOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'gl VBO 
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'gl VBO 
+                If settingValue = "1" Then
                     vboOpt.Checked = True
                 Else
                     vboOpt.Checked = False
                 End If
 
-                cvwv = objReader.ReadLine 'gl PBO 
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'gl PBO 
+                If settingValue = "1" Then
                     pboOpt.Checked = True
                 Else
                     pboOpt.Checked = False
                 End If
-                cvwv = objReader.ReadLine 'gl GLSL 
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'gl GLSL 
+                If settingValue = "1" Then
                     GLSLOpt.Checked = True
                 Else
                     GLSLOpt.Checked = False
                 End If
-                cvwv = objReader.ReadLine 'gl GLSL FILTER 
-                If cvwv = "1" Then
+                settingValue = objReader.ReadLine 'gl GLSL FILTER 
+                If settingValue = "1" Then
                     GLSLFilterOpt.Checked = True
                 Else
                     GLSLFilterOpt.Checked = False
@@ -680,7 +677,7 @@ Partial Public Class settingsWindow
 
         End If
         ' This reads and discards the line after the last field.
-        cvwv = objReader.ReadLine
+        settingValue = objReader.ReadLine
         objReader.Close()
         objReader = Nothing
         ' The buttons and path boxes are enabled only after the whole file has been read. Either
