@@ -368,7 +368,6 @@ Public Class arcadeWindow
     Function launchMAME()
 
         Dim tempRomname As String
-        Dim tempSysName As String
         If PathTOMAME = "" Or IsNothing(Gamelist_Grid.CurrentRow) Then
             MsgBox("NO GAME SELECTED")
         Else
@@ -477,7 +476,6 @@ Public Class arcadeWindow
             romName.Clear()
             machineName.Clear()
 
-            Dim linefromsettings As String
             Dim valuesfromsettings As String
             ' Reset so a reload starts from an empty command line instead of appending to the last
             ' one. Values are added as read, unquoted and space-separated, so a value containing a
@@ -486,8 +484,7 @@ Public Class arcadeWindow
             Dim reader As IO.StreamReader = New IO.StreamReader(filetocheck)
             'Load the settings from file, Declair other nassesarly vars
             Dim Line As String
-            Dim line2 As String
-            Dim lastSystemIndex, index2, index3, index4, index5, maxindex As Integer
+            Dim lastSystemIndex, index2, index3 As Integer
             ' The settings file is positional: each ReadLine takes the next line. The order here
             ' has to match the order the file is written in, and one added or missing line shifts
             ' every later value.
@@ -1163,10 +1160,7 @@ Public Class arcadeWindow
     ''' Only the first matching line is used, and a name with no match adds no row.
     ''' </summary>
     Function loadGamebase(ByRef name As String)
-        Dim intGameNameCounter As Integer ' Number of lines passed.
-        Dim mystringarray As ArrayList = New ArrayList
         Dim tmpbuffer() As String
-        Dim tmpstr As String
         Dim strm As String = My.Resources.gamelistfull
         Dim s_stream As New StringReader(strm)
 
@@ -1192,8 +1186,6 @@ Public Class arcadeWindow
                     Gamelist_Grid.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                     Exit Do
                 End If
-
-                intGameNameCounter += 1
             Loop While parser.EndOfData = False
         End Using
 

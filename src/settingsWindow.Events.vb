@@ -108,7 +108,7 @@ Partial Public Class settingsWindow
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ' Cancelling leaves the rom path unchanged. The same holds for every browse handler
             ' below.
-            romPathTXT.Text = Result.SelectedPath.ToString()
+            romPathTXT.Text = Result.SelectedPath
         End If
 
     End Sub
@@ -132,42 +132,42 @@ Partial Public Class settingsWindow
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            cfgPathTxt.Text = Result.SelectedPath.ToString()
+            cfgPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            nvramPathTxt.Text = Result.SelectedPath.ToString()
+            nvramPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            savestatePathTxt.Text = Result.SelectedPath.ToString()
+            savestatePathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            snapshotPathTxt.Text = Result.SelectedPath.ToString()
+            snapshotPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            diffPathTxt.Text = Result.SelectedPath.ToString()
+            diffPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            biosPathTxt.Text = Result.SelectedPath.ToString()
+            biosPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
@@ -370,7 +370,7 @@ Partial Public Class settingsWindow
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            artworkPath.Text = Result.SelectedPath.ToString()
+            artworkPath.Text = Result.SelectedPath
         End If
     End Sub
 
@@ -430,14 +430,14 @@ Partial Public Class settingsWindow
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            hashPath.Text = Result.SelectedPath.ToString()
+            hashPath.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub BGFXButton_Click(sender As Object, e As EventArgs) Handles BGFXButton.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            BGFXPath.Text = Result.SelectedPath.ToString()
+            BGFXPath.Text = Result.SelectedPath
         End If
     End Sub
 
@@ -485,63 +485,63 @@ Partial Public Class settingsWindow
     Private Sub PluginsBtn_Click(sender As Object, e As EventArgs) Handles PluginsBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            pluginsPathTxt.Text = Result.SelectedPath.ToString()
+            pluginsPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub languageBtn_Click(sender As Object, e As EventArgs) Handles languageBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            languagePathTxt.Text = Result.SelectedPath.ToString()
+            languagePathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub samplesBtn_Click(sender As Object, e As EventArgs) Handles samplesBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            samplesPathTxt.Text = Result.SelectedPath.ToString()
+            samplesPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub ctrlrBtn_Click(sender As Object, e As EventArgs) Handles ctrlrBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ctrlrPathTxt.Text = Result.SelectedPath.ToString()
+            ctrlrPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub looseBtn_Click(sender As Object, e As EventArgs) Handles looseBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            loosePathTxt.Text = Result.SelectedPath.ToString()
+            loosePathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub crosshairBtn_Click(sender As Object, e As EventArgs) Handles crosshairBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            crosshairPathTxt.Text = Result.SelectedPath.ToString()
+            crosshairPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub fontBtn_Click(sender As Object, e As EventArgs) Handles fontBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            fontPathTxt.Text = Result.SelectedPath.ToString()
+            fontPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub commentsBtn_Click(sender As Object, e As EventArgs) Handles commentsBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            commentsPathTxt.Text = Result.SelectedPath.ToString()
+            commentsPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub inputBtn_Click(sender As Object, e As EventArgs) Handles inputBtn.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            inputPathTxt.Text = Result.SelectedPath.ToString()
+            inputPathTxt.Text = Result.SelectedPath
         End If
     End Sub
 
@@ -560,140 +560,140 @@ Partial Public Class settingsWindow
     Private Sub glslMAMEBtn0_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn0.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME0.Text = Result.SelectedPath.ToString()
+            glslMAME0.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn1_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn1.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME1.Text = Result.SelectedPath.ToString()
+            glslMAME1.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn2_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn2.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME2.Text = Result.SelectedPath.ToString()
+            glslMAME2.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn3_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn3.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME3.Text = Result.SelectedPath.ToString()
+            glslMAME3.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn4_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn4.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME4.Text = Result.SelectedPath.ToString()
+            glslMAME4.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn5_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn5.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME5.Text = Result.SelectedPath.ToString()
+            glslMAME5.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn6_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn6.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME6.Text = Result.SelectedPath.ToString()
+            glslMAME6.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn7_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn7.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME7.Text = Result.SelectedPath.ToString()
+            glslMAME7.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn8_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn8.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME8.Text = Result.SelectedPath.ToString()
+            glslMAME8.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn9_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn9.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME9.Text = Result.SelectedPath.ToString()
+            glslMAME9.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn0_Click(sender As Object, e As EventArgs) Handles glslScreenBtn0.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen0.Text = Result.SelectedPath.ToString()
+            glslScreen0.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn1_Click(sender As Object, e As EventArgs) Handles glslScreenBtn1.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen1.Text = Result.SelectedPath.ToString()
+            glslScreen1.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn2_Click(sender As Object, e As EventArgs) Handles glslScreenBtn2.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen2.Text = Result.SelectedPath.ToString()
+            glslScreen2.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn3_Click(sender As Object, e As EventArgs) Handles glslScreenBtn3.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen3.Text = Result.SelectedPath.ToString()
+            glslScreen3.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn4_Click(sender As Object, e As EventArgs) Handles glslScreenBtn4.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen4.Text = Result.SelectedPath.ToString()
+            glslScreen4.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn5_Click(sender As Object, e As EventArgs) Handles glslScreenBtn5.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen5.Text = Result.SelectedPath.ToString()
+            glslScreen5.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn6_Click(sender As Object, e As EventArgs) Handles glslScreenBtn6.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen6.Text = Result.SelectedPath.ToString()
+            glslScreen6.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn7_Click(sender As Object, e As EventArgs) Handles glslScreenBtn7.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen7.Text = Result.SelectedPath.ToString()
+            glslScreen7.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn8_Click(sender As Object, e As EventArgs) Handles glslScreenBtn8.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen8.Text = Result.SelectedPath.ToString()
+            glslScreen8.Text = Result.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn9_Click(sender As Object, e As EventArgs) Handles glslScreenBtn9.Click
         Dim Result As New FolderBrowserDialog
         If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen9.Text = Result.SelectedPath.ToString()
+            glslScreen9.Text = Result.SelectedPath
         End If
     End Sub
 

@@ -20,8 +20,6 @@ Partial Public Class settingsWindow
         Else
             Directory.CreateDirectory(strDirectory)
         End If
-        Dim fileExists As Boolean
-        fileExists = System.IO.File.Exists(strFileName)
         'Declare variable 
         Dim file As System.IO.StreamWriter
 

@@ -15,7 +15,7 @@ Partial Public Class settingsWindow
         If SystemsGridView.CurrentRow.Cells(4).Value = "enabled" Then
             res = mBrowse.ShowDialog
             If res = Windows.Forms.DialogResult.OK Then
-                SystemsGridView.Rows(SystemsGridView.CurrentRow.Index).Cells(1).Value = mBrowse.SelectedPath.ToString
+                SystemsGridView.Rows(SystemsGridView.CurrentRow.Index).Cells(1).Value = mBrowse.SelectedPath
                 SystemsGridView.RefreshEdit() 'if file found draw overlays
             End If
         End If
@@ -36,7 +36,6 @@ Partial Public Class settingsWindow
 
         Dim stringreader0 As New IO.StringReader(systemsList)
         Dim counter As Integer = 0
-        Dim items As New ListViewItem
         SystemsGridView.ForeColor = Color.LightGreen
 
         Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(stringreader0)
