@@ -104,11 +104,11 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ' Cancelling leaves the rom path unchanged. The same holds for every browse handler
             ' below.
-            romPathTXT.Text = Result.SelectedPath
+            romPathTXT.Text = folderDialog.SelectedPath
         End If
 
     End Sub
@@ -130,44 +130,44 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            cfgPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            cfgPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            nvramPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            nvramPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            savestatePathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            savestatePathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            snapshotPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            snapshotPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            diffPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            diffPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            biosPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            biosPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
@@ -368,9 +368,9 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            artworkPath.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            artworkPath.Text = folderDialog.SelectedPath
         End If
     End Sub
 
@@ -428,23 +428,23 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            hashPath.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            hashPath.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub BGFXButton_Click(sender As Object, e As EventArgs) Handles BGFXButton.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            BGFXPath.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            BGFXPath.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub BGFXShadowButton_Click(sender As Object, e As EventArgs) Handles BGFXShadowButton.Click
-        Dim Result As New OpenFileDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            BGFXShadow.Text = Result.FileName
+        Dim fdlg As New OpenFileDialog
+        If fdlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            BGFXShadow.Text = fdlg.FileName
         End If
     End Sub
 
@@ -465,9 +465,9 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub BGFXLUT_Btn_Click(sender As Object, e As EventArgs) Handles BGFXLUT_Btn.Click
-        Dim Result As New OpenFileDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            BGFXLUT.Text = Result.FileName
+        Dim fdlg As New OpenFileDialog
+        If fdlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            BGFXLUT.Text = fdlg.FileName
         End If
     End Sub
 
@@ -483,65 +483,65 @@ Partial Public Class settingsWindow
     End Sub
 
     Private Sub PluginsBtn_Click(sender As Object, e As EventArgs) Handles PluginsBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            pluginsPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            pluginsPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub languageBtn_Click(sender As Object, e As EventArgs) Handles languageBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            languagePathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            languagePathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub samplesBtn_Click(sender As Object, e As EventArgs) Handles samplesBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            samplesPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            samplesPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub ctrlrBtn_Click(sender As Object, e As EventArgs) Handles ctrlrBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ctrlrPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ctrlrPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub looseBtn_Click(sender As Object, e As EventArgs) Handles looseBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            loosePathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            loosePathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub crosshairBtn_Click(sender As Object, e As EventArgs) Handles crosshairBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            crosshairPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            crosshairPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub fontBtn_Click(sender As Object, e As EventArgs) Handles fontBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            fontPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            fontPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub commentsBtn_Click(sender As Object, e As EventArgs) Handles commentsBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            commentsPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            commentsPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub inputBtn_Click(sender As Object, e As EventArgs) Handles inputBtn.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            inputPathTxt.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            inputPathTxt.Text = folderDialog.SelectedPath
         End If
     End Sub
 
@@ -558,142 +558,142 @@ Partial Public Class settingsWindow
     ''' replaces that box's text.
     ''' </summary>
     Private Sub glslMAMEBtn0_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn0.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME0.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME0.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn1_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn1.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME1.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME1.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn2_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn2.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME2.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME2.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn3_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn3.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME3.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME3.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn4_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn4.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME4.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME4.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn5_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn5.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME5.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME5.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn6_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn6.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME6.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME6.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn7_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn7.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME7.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME7.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn8_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn8.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME8.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME8.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslMAMEBtn9_Click(sender As Object, e As EventArgs) Handles glslMAMEBtn9.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslMAME9.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslMAME9.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn0_Click(sender As Object, e As EventArgs) Handles glslScreenBtn0.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen0.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen0.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn1_Click(sender As Object, e As EventArgs) Handles glslScreenBtn1.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen1.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen1.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn2_Click(sender As Object, e As EventArgs) Handles glslScreenBtn2.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen2.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen2.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn3_Click(sender As Object, e As EventArgs) Handles glslScreenBtn3.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen3.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen3.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn4_Click(sender As Object, e As EventArgs) Handles glslScreenBtn4.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen4.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen4.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn5_Click(sender As Object, e As EventArgs) Handles glslScreenBtn5.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen5.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen5.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn6_Click(sender As Object, e As EventArgs) Handles glslScreenBtn6.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen6.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen6.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn7_Click(sender As Object, e As EventArgs) Handles glslScreenBtn7.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen7.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen7.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn8_Click(sender As Object, e As EventArgs) Handles glslScreenBtn8.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen8.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen8.Text = folderDialog.SelectedPath
         End If
     End Sub
 
     Private Sub glslScreenBtn9_Click(sender As Object, e As EventArgs) Handles glslScreenBtn9.Click
-        Dim Result As New FolderBrowserDialog
-        If Result.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            glslScreen9.Text = Result.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        If folderDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            glslScreen9.Text = folderDialog.SelectedPath
         End If
     End Sub
 

@@ -1,4 +1,4 @@
-Module Module1
+Module Globals
 
     ''' <summary>
     ''' The shared As clause makes both names String.
