@@ -442,10 +442,11 @@ Partial Public Class settingsWindow
         Dim strFileName As String = mameiniTxt.Text
         Dim strDirectory As String = Path.GetDirectoryName(mameiniTxt.Text)
 
+        Dim strNewFile As String = Path.Combine(strDirectory, "Original mame.ini")
+
         ' The file found at the first save is kept once, as "Original mame.ini" beside it.
-        If System.IO.File.Exists(strFileName) AndAlso Not System.IO.File.Exists(Path.Combine(strDirectory, "Original mame.ini")) Then
+        If System.IO.File.Exists(strFileName) AndAlso Not System.IO.File.Exists(strNewFile) Then
             Dim strExistingFile As String = mameiniTxt.Text
-            Dim strNewFile As String = Path.Combine(strDirectory, "Original mame.ini")
 
             If System.IO.File.Exists(strExistingFile) Then
                 System.IO.File.Copy(strExistingFile, strNewFile)
